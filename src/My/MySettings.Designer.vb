@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8750/register")> _
+        Public ReadOnly Property torreNixRegisterUrl() As String
+            Get
+                Return CType(Me("torreNixRegisterUrl"), String)
+            End Get
+        End Property
     End Class
 End Namespace
 

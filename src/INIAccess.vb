@@ -14,17 +14,18 @@ Module INIAccess
         End If
 
         Dim last As Integer = at
+        Dim found As Integer = -1
         For i As Integer = at + 1 To lines.Count - 1
             Dim line As String = lines(i).Trim()
             If line.StartsWith("[") Then Exit For
             If line.Contains("=") AndAlso String.Equals(line.Split("="c)(0).Trim(), Key, StringComparison.OrdinalIgnoreCase) Then
-                lines(i) = Key & "=" & Value
-                IO.File.WriteAllLines(FileName, lines)
-                Return
+                found = i
+                Exit For
             End If
             If line <> "" Then last = i
         Next
-        lines.Insert(last + 1, Key & "=" & Value)
+        Dim entry As String = Key & "=" & Value
+        If found >= 0 Then lines(found) = entry Else lines.Insert(last + 1, entry)
         IO.File.WriteAllLines(FileName, lines)
     End Sub
 End Module

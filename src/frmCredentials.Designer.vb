@@ -29,7 +29,7 @@ Partial Class frmCredentials
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnRegister = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
-        Me.txtUname = New System.Windows.Forms.Label()
+        Me.lblUnitName = New System.Windows.Forms.Label()
         Me.txtUnitName = New System.Windows.Forms.TextBox()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -95,14 +95,14 @@ Partial Class frmCredentials
         Me.Button2.Text = "Cancel"
         Me.Button2.UseVisualStyleBackColor = True
         '
-        'txtUname
+        'lblUnitName
         '
-        Me.txtUname.AutoSize = True
-        Me.txtUname.Location = New System.Drawing.Point(194, 120)
-        Me.txtUname.Name = "txtUname"
-        Me.txtUname.Size = New System.Drawing.Size(85, 13)
-        Me.txtUname.TabIndex = 12
-        Me.txtUname.Text = "Enter Unit Name"
+        Me.lblUnitName.AutoSize = True
+        Me.lblUnitName.Location = New System.Drawing.Point(194, 120)
+        Me.lblUnitName.Name = "lblUnitName"
+        Me.lblUnitName.Size = New System.Drawing.Size(85, 13)
+        Me.lblUnitName.TabIndex = 12
+        Me.lblUnitName.Text = "Enter Unit Name"
         '
         'txtUnitName
         '
@@ -116,7 +116,7 @@ Partial Class frmCredentials
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(443, 232)
-        Me.Controls.Add(Me.txtUname)
+        Me.Controls.Add(Me.lblUnitName)
         Me.Controls.Add(Me.txtUnitName)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.btnRegister)
@@ -142,6 +142,6 @@ Partial Class frmCredentials
     Friend WithEvents Label2 As Label
     Friend WithEvents btnRegister As Button
     Friend WithEvents Button2 As Button
-    Friend WithEvents txtUname As Label
+    Friend WithEvents lblUnitName As Label
     Friend WithEvents txtUnitName As TextBox
 End Class

@@ -21,7 +21,7 @@ Public Class frmCredentials
         End If
     End Sub
 
-    Private Sub TextBox1_KeyPress(ByVal sender As Object,
+    Private Sub txtUnitName_KeyPress(ByVal sender As Object,
     ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles txtUnitName.KeyPress
         ' Setting KeyChar to Chr(0) drops a typed apostrophe, so the unit name cannot be keyed

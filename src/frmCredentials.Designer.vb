@@ -28,7 +28,7 @@ Partial Class frmCredentials
         Me.txtPsw = New System.Windows.Forms.TextBox()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnRegister = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
         Me.lblUnitName = New System.Windows.Forms.Label()
         Me.txtUnitName = New System.Windows.Forms.TextBox()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -86,14 +86,14 @@ Partial Class frmCredentials
         Me.btnRegister.Text = "Register"
         Me.btnRegister.UseVisualStyleBackColor = True
         '
-        'Button2
+        'btnCancel
         '
-        Me.Button2.Location = New System.Drawing.Point(325, 171)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(90, 35)
-        Me.Button2.TabIndex = 10
-        Me.Button2.Text = "Cancel"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.btnCancel.Location = New System.Drawing.Point(325, 171)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(90, 35)
+        Me.btnCancel.TabIndex = 10
+        Me.btnCancel.Text = "Cancel"
+        Me.btnCancel.UseVisualStyleBackColor = True
         '
         'lblUnitName
         '
@@ -118,7 +118,7 @@ Partial Class frmCredentials
         Me.ClientSize = New System.Drawing.Size(443, 232)
         Me.Controls.Add(Me.lblUnitName)
         Me.Controls.Add(Me.txtUnitName)
-        Me.Controls.Add(Me.Button2)
+        Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnRegister)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.txtPsw)
@@ -141,7 +141,7 @@ Partial Class frmCredentials
     Friend WithEvents txtPsw As TextBox
     Friend WithEvents Label2 As Label
     Friend WithEvents btnRegister As Button
-    Friend WithEvents Button2 As Button
+    Friend WithEvents btnCancel As Button
     Friend WithEvents lblUnitName As Label
     Friend WithEvents txtUnitName As TextBox
 End Class

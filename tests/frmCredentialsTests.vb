@@ -7,7 +7,7 @@ Public Class frmCredentialsTests
             Assert.Equal("torreNix Account Access", f.Text)
             Assert.NotNull(f.PictureBox1.Image)
             Assert.Equal("Register", f.btnRegister.Text)
-            Assert.Equal("Cancel", f.Button2.Text)
+            Assert.Equal("Cancel", f.btnCancel.Text)
         End Using
     End Sub
 
@@ -15,7 +15,7 @@ Public Class frmCredentialsTests
     Public Sub CancelClosesTheDialog()
         Dim f As New frmCredentials()
         f.Show()
-        f.Button2.PerformClick()
+        f.btnCancel.PerformClick()
         Assert.True(f.IsDisposed)
     End Sub
 

@@ -4,7 +4,7 @@ Public Class frmCredentials
 
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         Call Me.Close()
     End Sub
 
